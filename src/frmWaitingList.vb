@@ -10,7 +10,7 @@ Public Class frmWaitingList
 
     End Sub
 
-    ' Create a module-level queue woking list to hold
+    ' Create a module-level queue to hold the waiting list
     Dim mqueWaitingList As New Queue
 
     Private Sub frmWaitingList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
